@@ -12,7 +12,6 @@ Public Class AddressBookDataSetTests
         Assert.Equal("Turing", book.Addresses.FindByAddressID(1).LastName)
     End Sub
 
-    ' J1
     <Fact>
     Public Sub KeepsEntriesNumberedInOrder()
         Dim book = NewBook()
@@ -29,7 +28,6 @@ Public Class AddressBookDataSetTests
         Assert.Equal({"0 Ada 555-0101", "1 Alan 555-0102", "2 Grace 555-0103"}, seen)
     End Sub
 
-    ' J2
     <Fact>
     Public Sub FindsByIdOrNothing()
         Dim book = NewBook()
@@ -37,7 +35,6 @@ Public Class AddressBookDataSetTests
         Assert.Null(book.Addresses.FindByAddressID(7))
     End Sub
 
-    ' J3
     <Fact>
     Public Sub ChangesAndRemovesEntries()
         Dim book = NewBook()
@@ -51,7 +48,6 @@ Public Class AddressBookDataSetTests
         Assert.Equal("Alan", book.Addresses(0).FirstName)
     End Sub
 
-    ' J4
     <Fact>
     Public Sub RefusesMissingFieldAndLeavesBookAsItWas()
         Dim book = NewBook()
@@ -84,7 +80,6 @@ Public Class AddressBookDataSetTests
         Assert.Equal(0, book.Addresses(0).AddressID)
     End Sub
 
-    ' J5
     <Fact>
     Public Sub ReportsTypedChanges()
         Dim book As New AddressBookDataSet
@@ -102,7 +97,6 @@ Public Class AddressBookDataSetTests
                       "Deleting Delete Augusta", "Deleted Delete Detached"}, log)
     End Sub
 
-    ' J6
     <Fact>
     Public Sub SavesToAndLoadsFromXmlFile()
         Dim path = IO.Path.GetTempFileName()
@@ -129,7 +123,6 @@ Public Class AddressBookDataSetTests
         AssertBook(CType(serializer.Deserialize(New StringReader(text.ToString())), AddressBookDataSet))
     End Sub
 
-    ' J7
     <Theory>
     <InlineData(SerializationFormat.Xml, SchemaSerializationMode.IncludeSchema)>
     <InlineData(SerializationFormat.Xml, SchemaSerializationMode.ExcludeSchema)>
@@ -145,7 +138,6 @@ Public Class AddressBookDataSetTests
         AssertBook(CType(formatter.Deserialize(stream), AddressBookDataSet))
     End Sub
 
-    ' J8
     <Fact>
     Public Sub ClonesEmptyAndCopiesWithRows()
         Dim book = NewBook()
@@ -164,7 +156,6 @@ Public Class AddressBookDataSetTests
         AssertBook(CType(book.Copy(), AddressBookDataSet))
     End Sub
 
-    ' J9
     <Fact>
     Public Sub DescribesItsXmlType()
         Const ns = "http://tempuri.org/AddressBookDataSet.xsd"
